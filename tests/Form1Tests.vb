@@ -75,4 +75,3 @@ Public Class Form1Tests
         End Using
     End Sub
 End Class
-
