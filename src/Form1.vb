@@ -10,11 +10,14 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Each comparison converts TextBox1.Text to a number at run time, and And evaluates both
-        ' sides, so an empty or non-numeric amount throws InvalidCastException whichever month is
-        ' chosen. Bands are half-open: 999 falls in the first band and 1000 in the second, and
-        ' negative amounts land in the first. Amounts of 500000 or more, or month text not in the
-        ' list, match no branch and leave TextBox2 showing its previous value.
-        If ComboBox1.Text = "يناير" And TextBox1.Text < 1000 Then
+        ' sides, so an empty or non-numeric amount is caught first and clears TextBox2 whichever
+        ' month is chosen. Bands are half-open: 999 falls in the first band and 1000 in the second,
+        ' and negative amounts land in the first. Amounts of 500000 or more, or month text not in
+        ' the list, match no branch and clear TextBox2 as well.
+        If Not IsNumeric(TextBox1.Text) Then
+            TextBox2.Text = ""
+
+        ElseIf ComboBox1.Text = "يناير" And TextBox1.Text < 1000 Then
             ' The number is turned into text using the current culture, so the decimal separator
             ' shown follows the regional settings.
             TextBox2.Text = 5.25
@@ -178,6 +181,8 @@ Public Class Form1
         ElseIf ComboBox1.Text = "ديسمبر" And (TextBox1.Text >= 50000 And TextBox1.Text < 500000) Then
             TextBox2.Text = 36
 
+        Else
+            TextBox2.Text = ""
 
         End If
 

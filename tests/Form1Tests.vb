@@ -34,11 +34,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyAmountThrowsAndAmountOffTheTableLeavesTheResult()
+    Public Sub EmptyAmountAndAmountOffTheTableClearTheResult()
         Using f = Shown()
-            Assert.Throws(Of InvalidCastException)(Function() Compute(f, "يناير", ""))
             Compute(f, "يناير", "500")
-            Assert.Equal(CStr(5.25), Compute(f, "فبراير", "500000"))
+            Assert.Equal("", Compute(f, "يناير", ""))
+            Compute(f, "يناير", "500")
+            Assert.Equal("", Compute(f, "فبراير", "500000"))
         End Using
     End Sub
 
