@@ -3,8 +3,8 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' These spellings must stay identical to the ones tested in Button1_Click, because the
         ' month is matched by exact text, not by list index.
-        Dim Masrof() As String = New String() {"يناير", "فبراير", "مارس", "ابريل", "مايو", "يونيه", "يوليه", "اغسطس", "سبتمبر", "اكتوبر", "نوفمبر", "ديسمبر"}
-        Me.ComboBox1.Items.AddRange(Masrof)
+        Dim Months() As String = New String() {"يناير", "فبراير", "مارس", "ابريل", "مايو", "يونيه", "يوليه", "اغسطس", "سبتمبر", "اكتوبر", "نوفمبر", "ديسمبر"}
+        Me.ComboBox1.Items.AddRange(Months)
 
     End Sub
 
